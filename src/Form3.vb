@@ -29,7 +29,11 @@ Public Class Form3
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Form1.ScanNetworks()
+    End Sub
 
+    Private Sub Button122_Click(sender As Object, e As EventArgs) Handles Button122.Click
+        Form1.AddAdapter(TextBox122.Text)
     End Sub
 
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load

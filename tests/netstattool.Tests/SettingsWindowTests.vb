@@ -1,0 +1,32 @@
+Public Class SettingsWindowTests
+
+    <Fact>
+    Sub CustomAdapterIsListedOnceAlsoAfterRescan()
+        Dim settings = Program.Settings()
+        Dim list = MainWindow().ComboBox1.Items
+        settings.TextBox122.Text = "custom0"
+        settings.Button122.PerformClick()
+        settings.Button122.PerformClick()
+        settings.Button3.PerformClick()
+        Assert.Single(list.Cast(Of String)().Where(Function(name) name = "custom0"))
+    End Sub
+
+    <Fact>
+    Sub EmptyCustomAdapterAddsNothing()
+        Dim settings = Program.Settings()
+        Dim list = MainWindow().ComboBox1.Items
+        Dim count = list.Count
+        settings.TextBox122.Text = ""
+        settings.Button122.PerformClick()
+        Assert.Equal(count, list.Count)
+    End Sub
+
+    <Fact>
+    Sub RescanListsLoopback()
+        Dim settings = Program.Settings()
+        Dim list = MainWindow().ComboBox1.Items
+        list.Remove("lo")
+        settings.Button3.PerformClick()
+        Assert.Contains("lo", list.Cast(Of String)())
+    End Sub
+End Class
