@@ -29,4 +29,11 @@ Public Class SettingsWindowTests
         settings.Button3.PerformClick()
         Assert.Contains("lo", list.Cast(Of String)())
     End Sub
+
+    <Fact>
+    Sub LeftPressOnSettingsReturns()
+        Dim settings = Program.Settings()
+        Dim raise = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Assert.Null(Record.Exception(Sub() raise.Invoke(settings, {New MouseEventArgs(MouseButtons.Left, 1, 20, 20, 0)})))
+    End Sub
 End Class
