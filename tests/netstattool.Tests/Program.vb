@@ -9,6 +9,7 @@ Module Program
         Return form
     End Function
 
+    ' The settings window as Button1 opens it, its checkboxes cleared.
     Function Settings() As Global.netstattool.Form3
         MainWindow().Button1.PerformClick()
         Dim form = Global.netstattool.My.MyProject.Forms.Form3
