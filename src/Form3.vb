@@ -13,7 +13,7 @@ Public Class Form3
     Public Const WM_NCLBUTTONDOWN As Integer = &HA1
     Public Const HT_CAPTION As Integer = &H2
 
-    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseDown, Panel1.MouseDown
+    Private Sub Form3_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseDown, Panel1.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' Mouse capture is dropped first, or the system cannot take over the drag.
             ReleaseCapture()
