@@ -28,10 +28,10 @@ Public Class Form1
                 lastReceived = stats.BytesReceived
                 lastSent = stats.BytesSent
             End If
-            If Not Form3.CheckBox222.Checked Then
+            If Not Form3.CheckBox2.Checked Then
                 Label1.Text = "dl: " & stats.BytesReceived - lastReceived & " B/s   ul: " & stats.BytesSent - lastSent & " B/s"
             End If
-            If Not Form3.CheckBox322.Checked Then
+            If Not Form3.CheckBox3.Checked Then
                 Label2.Text = "received: " & stats.BytesReceived & " B   sent: " & stats.BytesSent & " B"
             End If
             lastReceived = stats.BytesReceived
@@ -41,7 +41,7 @@ Public Class Form1
 
     Private Sub TabControl1_Selecting(sender As Object, e As TabControlCancelEventArgs) Handles TabControl1.Selecting
         ' The stats page opens only once it is unlocked in the advanced settings.
-        If e.TabPage Is TabPage2 AndAlso Not Form3.CheckBox122.Checked Then e.Cancel = True
+        If e.TabPage Is TabPage2 AndAlso Not Form3.CheckBox1.Checked Then e.Cancel = True
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

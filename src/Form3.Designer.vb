@@ -22,11 +22,11 @@ Partial Class Form3
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.CheckBox122 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox222 = New System.Windows.Forms.CheckBox()
-        Me.CheckBox322 = New System.Windows.Forms.CheckBox()
-        Me.Button122 = New System.Windows.Forms.Button()
-        Me.TextBox122 = New System.Windows.Forms.TextBox()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Panel3 = New System.Windows.Forms.Panel()
@@ -35,62 +35,62 @@ Partial Class Form3
         Me.Button3 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
-        'CheckBox122
+        'CheckBox1
         '
-        Me.CheckBox122.AutoSize = True
-        Me.CheckBox122.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.CheckBox122.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox122.Location = New System.Drawing.Point(12, 12)
-        Me.CheckBox122.Name = "CheckBox122"
-        Me.CheckBox122.Size = New System.Drawing.Size(108, 17)
-        Me.CheckBox122.TabIndex = 0
-        Me.CheckBox122.Text = "unlock stats page"
-        Me.CheckBox122.UseVisualStyleBackColor = True
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.CheckBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CheckBox1.Location = New System.Drawing.Point(12, 12)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(108, 17)
+        Me.CheckBox1.TabIndex = 0
+        Me.CheckBox1.Text = "unlock stats page"
+        Me.CheckBox1.UseVisualStyleBackColor = True
         '
-        'CheckBox222
+        'CheckBox2
         '
-        Me.CheckBox222.AutoSize = True
-        Me.CheckBox222.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.CheckBox222.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox222.Location = New System.Drawing.Point(12, 35)
-        Me.CheckBox222.Name = "CheckBox222"
-        Me.CheckBox222.Size = New System.Drawing.Size(133, 17)
-        Me.CheckBox222.TabIndex = 1
-        Me.CheckBox222.Text = "stop updating dl/ul rate"
-        Me.CheckBox222.UseVisualStyleBackColor = True
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.CheckBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CheckBox2.Location = New System.Drawing.Point(12, 35)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(133, 17)
+        Me.CheckBox2.TabIndex = 1
+        Me.CheckBox2.Text = "stop updating dl/ul rate"
+        Me.CheckBox2.UseVisualStyleBackColor = True
         '
-        'CheckBox322
+        'CheckBox3
         '
-        Me.CheckBox322.AutoSize = True
-        Me.CheckBox322.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.CheckBox322.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox322.Location = New System.Drawing.Point(12, 58)
-        Me.CheckBox322.Name = "CheckBox322"
-        Me.CheckBox322.Size = New System.Drawing.Size(137, 17)
-        Me.CheckBox322.TabIndex = 2
-        Me.CheckBox322.Text = "stop updating dl/ul stats"
-        Me.CheckBox322.UseVisualStyleBackColor = True
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.CheckBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CheckBox3.Location = New System.Drawing.Point(12, 58)
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Size = New System.Drawing.Size(137, 17)
+        Me.CheckBox3.TabIndex = 2
+        Me.CheckBox3.Text = "stop updating dl/ul stats"
+        Me.CheckBox3.UseVisualStyleBackColor = True
         '
-        'Button122
+        'Button1
         '
-        Me.Button122.BackColor = System.Drawing.Color.White
-        Me.Button122.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button122.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button122.Location = New System.Drawing.Point(118, 81)
-        Me.Button122.Name = "Button122"
-        Me.Button122.Size = New System.Drawing.Size(122, 20)
-        Me.Button122.TabIndex = 3
-        Me.Button122.Text = "add custom adapter"
-        Me.Button122.UseVisualStyleBackColor = False
+        Me.Button1.BackColor = System.Drawing.Color.White
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.Location = New System.Drawing.Point(118, 81)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(122, 20)
+        Me.Button1.TabIndex = 3
+        Me.Button1.Text = "add custom adapter"
+        Me.Button1.UseVisualStyleBackColor = False
         '
-        'TextBox122
+        'TextBox1
         '
-        Me.TextBox122.BackColor = System.Drawing.Color.White
-        Me.TextBox122.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox122.Location = New System.Drawing.Point(12, 81)
-        Me.TextBox122.Name = "TextBox122"
-        Me.TextBox122.Size = New System.Drawing.Size(100, 20)
-        Me.TextBox122.TabIndex = 4
+        Me.TextBox1.BackColor = System.Drawing.Color.White
+        Me.TextBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox1.Location = New System.Drawing.Point(12, 81)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(100, 20)
+        Me.TextBox1.TabIndex = 4
         '
         'Panel1
         '
@@ -161,11 +161,11 @@ Partial Class Form3
         Me.Controls.Add(Me.Panel3)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.TextBox122)
-        Me.Controls.Add(Me.Button122)
-        Me.Controls.Add(Me.CheckBox322)
-        Me.Controls.Add(Me.CheckBox222)
-        Me.Controls.Add(Me.CheckBox122)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.CheckBox3)
+        Me.Controls.Add(Me.CheckBox2)
+        Me.Controls.Add(Me.CheckBox1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Form3"
         Me.Opacity = 0.85R
@@ -179,11 +179,11 @@ Partial Class Form3
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents CheckBox122 As CheckBox
-    Friend WithEvents CheckBox222 As CheckBox
-    Friend WithEvents CheckBox322 As CheckBox
-    Friend WithEvents Button122 As Button
-    Friend WithEvents TextBox122 As TextBox
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents CheckBox2 As CheckBox
+    Friend WithEvents CheckBox3 As CheckBox
+    Friend WithEvents Button1 As Button
+    Friend WithEvents TextBox1 As TextBox
     Friend WithEvents Panel1 As Panel
     Friend WithEvents Panel2 As Panel
     Friend WithEvents Panel3 As Panel

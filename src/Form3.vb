@@ -32,8 +32,8 @@ Public Class Form3
         Form1.ScanNetworks()
     End Sub
 
-    Private Sub Button122_Click(sender As Object, e As EventArgs) Handles Button122.Click
-        Form1.AddAdapter(TextBox122.Text)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Form1.AddAdapter(TextBox1.Text)
     End Sub
 
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load

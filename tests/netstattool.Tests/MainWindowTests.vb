@@ -20,7 +20,7 @@ Public Class MainWindowTests
         Assert.True(Downloaded(main) >= 1200000, main.Label1.Text)
         Pump(1200)
         Assert.True(Downloaded(main) < 1200000, main.Label1.Text)
-        settings.CheckBox222.Checked = True
+        settings.CheckBox2.Checked = True
         Dim frozen = main.Label1.Text
         LoopbackTraffic()
         Pump(1200)
@@ -31,12 +31,12 @@ Public Class MainWindowTests
     Sub TotalsFreezeWhileStopped()
         Dim settings = Program.Settings()
         Dim main = WatchLoopback()
-        settings.CheckBox322.Checked = True
+        settings.CheckBox3.Checked = True
         Dim frozen = main.Label2.Text
         LoopbackTraffic()
         Pump(1200)
         Assert.Equal(frozen, main.Label2.Text)
-        settings.CheckBox322.Checked = False
+        settings.CheckBox3.Checked = False
         Pump(1200)
         Assert.NotEqual(frozen, main.Label2.Text)
     End Sub
@@ -61,7 +61,7 @@ Public Class MainWindowTests
         main.TabControl1.SelectedTab = main.TabPage1
         main.TabControl1.SelectedTab = main.TabPage2
         Assert.Same(main.TabPage1, main.TabControl1.SelectedTab)
-        settings.CheckBox122.Checked = True
+        settings.CheckBox1.Checked = True
         main.TabControl1.SelectedTab = main.TabPage2
         Assert.Same(main.TabPage2, main.TabControl1.SelectedTab)
     End Sub
@@ -69,12 +69,12 @@ Public Class MainWindowTests
     <Fact>
     Sub SettingsXHidesAndKeepsStates()
         Dim settings = Program.Settings()
-        settings.CheckBox222.Checked = True
+        settings.CheckBox2.Checked = True
         settings.Button2.PerformClick()
         Assert.False(settings.Visible)
         MainWindow().Button1.PerformClick()
         Assert.Same(settings, Global.netstattool.My.MyProject.Forms.Form3)
         Assert.True(settings.Visible)
-        Assert.True(settings.CheckBox222.Checked)
+        Assert.True(settings.CheckBox2.Checked)
     End Sub
 End Class

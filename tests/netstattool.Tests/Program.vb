@@ -13,9 +13,9 @@ Module Program
     Function Settings() As Global.netstattool.Form3
         MainWindow().Button1.PerformClick()
         Dim form = Global.netstattool.My.MyProject.Forms.Form3
-        form.CheckBox122.Checked = False
-        form.CheckBox222.Checked = False
-        form.CheckBox322.Checked = False
+        form.CheckBox1.Checked = False
+        form.CheckBox2.Checked = False
+        form.CheckBox3.Checked = False
         Return form
     End Function
 

@@ -4,9 +4,9 @@ Public Class SettingsWindowTests
     Sub CustomAdapterIsListedOnceAlsoAfterRescan()
         Dim settings = Program.Settings()
         Dim list = MainWindow().ComboBox1.Items
-        settings.TextBox122.Text = "custom0"
-        settings.Button122.PerformClick()
-        settings.Button122.PerformClick()
+        settings.TextBox1.Text = "custom0"
+        settings.Button1.PerformClick()
+        settings.Button1.PerformClick()
         settings.Button3.PerformClick()
         Assert.Single(list.Cast(Of String)().Where(Function(name) name = "custom0"))
     End Sub
@@ -16,8 +16,8 @@ Public Class SettingsWindowTests
         Dim settings = Program.Settings()
         Dim list = MainWindow().ComboBox1.Items
         Dim count = list.Count
-        settings.TextBox122.Text = ""
-        settings.Button122.PerformClick()
+        settings.TextBox1.Text = ""
+        settings.Button1.PerformClick()
         Assert.Equal(count, list.Count)
     End Sub
 
